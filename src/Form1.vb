@@ -42,7 +42,7 @@ Public Class Form1
         ' -1 is HWND_TOPMOST, placing the window above non-topmost windows.
         Try
             ' Stay on top
-            SetWindowPos(Me.Handle, -1, 0, 0, 0, 0, SWP_NOSIZE)
+            SetWindowPos(Me.Handle, -1, 0, 0, 0, 0, SWP_NOSIZE Or SWP_NOMOVE)
         Catch ex As Exception
 
         End Try
