@@ -7,10 +7,9 @@ Public Class Form1Tests
 
     Private Const Lenny As String = "( ͡° ͜ʖ ͡°)"
 
-    Private Shared Function Click(form As Form, name As String) As Form
+    Private Shared Sub Click(form As Form, name As String)
         CType(form.Controls(name), Button).PerformClick()
-        Return form
-    End Function
+    End Sub
 
     Private Shared Function ShownForm() As Form1
         Dim form As New Form1()
@@ -42,7 +41,8 @@ Public Class Form1Tests
     Public Sub RestoreButtonPutsTheSavedTextBack()
         Clipboard.SetText("hello world")
         Using form = ShownForm()
-            Click(Click(form, "Button1"), "Button2")
+            Click(form, "Button1")
+            Click(form, "Button2")
         End Using
         Assert.That(Clipboard.GetText(), [Is].EqualTo("hello world"))
 
